@@ -23,22 +23,22 @@ Public Class Form1
 
         InitializeComponent()
         Try
-            ' Any exception from this read, not only a missing file, rewrites all ten files as
-            ' empty text before loading continues.
+            ' Any exception from this read creates, as empty text, whichever of the ten files are
+            ' missing, and keeps the others, before loading continues.
             TextBox1.Text = System.IO.File.ReadAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "/R1.br")
         Catch ex As Exception
             ' Windows accepts both "/" and "\" as path separators, so these paths name the same
             ' files that the reads and saves use.
-            System.IO.File.WriteAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R1.br", "")
-            System.IO.File.WriteAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R2.br", "")
-            System.IO.File.WriteAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R3.br", "")
-            System.IO.File.WriteAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R4.br", "")
-            System.IO.File.WriteAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R5.br", "")
-            System.IO.File.WriteAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R6.br", "")
-            System.IO.File.WriteAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R7.br", "")
-            System.IO.File.WriteAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R8.br", "")
-            System.IO.File.WriteAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R9.br", "")
-            System.IO.File.WriteAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R10.br", "")
+            System.IO.File.AppendAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R1.br", "")
+            System.IO.File.AppendAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R2.br", "")
+            System.IO.File.AppendAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R3.br", "")
+            System.IO.File.AppendAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R4.br", "")
+            System.IO.File.AppendAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R5.br", "")
+            System.IO.File.AppendAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R6.br", "")
+            System.IO.File.AppendAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R7.br", "")
+            System.IO.File.AppendAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R8.br", "")
+            System.IO.File.AppendAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R9.br", "")
+            System.IO.File.AppendAllText(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData + "\R10.br", "")
 
         End Try
 

@@ -57,6 +57,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub LoadWithoutTheFirstFileKeepsTheOtherNotes()
+        Open().Dispose()
+        File.Delete(NoteFile(1))
+        File.WriteAllText(NoteFile(2), "note 2")
+        Dim form = Open()
+        Assert.Equal("", File.ReadAllText(NoteFile(1)))
+        Assert.Equal("note 2", File.ReadAllText(NoteFile(2)))
+        Assert.Equal("note 2", form.TextBox2.Text)
+    End Sub
+
+    <Fact>
     Public Sub EditMakesTheBoxWritableAndUncoversSave()
         Dim form = Open()
         form.Button1.PerformClick()
