@@ -77,16 +77,16 @@ Public Class Form1Tests
     End Sub
 
     <Theory>
-    <InlineData(1, "TextBox1", 1)>
-    <InlineData(8, "TextBox9", 8)>
-    Public Sub SaveKeepsTheNoteForTheNextStart(edit As Integer, box As String, file As Integer)
+    <InlineData(1, "TextBox1")>
+    <InlineData(8, "TextBox9")>
+    Public Sub SaveKeepsTheNoteForTheNextStart(note As Integer, box As String)
         Dim form = Open()
-        CType(form.Controls("Button" & edit), Button).PerformClick()
+        CType(form.Controls("Button" & note), Button).PerformClick()
         form.Controls(box).Text = "buy milk"
-        CType(form.Controls("Button" & (edit + 10)), Button).PerformClick()
+        CType(form.Controls("Button" & (note + 10)), Button).PerformClick()
         Assert.True(CType(form.Controls(box), TextBox).ReadOnly)
-        Assert.True(form.Controls("Button" & edit).Visible)
-        Assert.Equal("buy milk", System.IO.File.ReadAllText(NoteFile(file)))
+        Assert.True(form.Controls("Button" & note).Visible)
+        Assert.Equal("buy milk", File.ReadAllText(NoteFile(note)))
         Assert.Equal("buy milk", Open().Controls(box).Text)
     End Sub
 
